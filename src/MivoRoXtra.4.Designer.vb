@@ -1,0 +1,4 @@
+Partial Public Class MivoRoXtra
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

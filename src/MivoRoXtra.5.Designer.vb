@@ -1,0 +1,4 @@
+Partial Class MivoRoXtra
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
