@@ -8,7 +8,7 @@ if ! command -v mono >/dev/null; then
     apt-get update -q
     DEBIAN_FRONTEND=noninteractive apt-get install -y -q mono-devel
 fi
-if ! pg_lsclusters -h | grep -q online; then
+if ! pg_lsclusters -h | grep online >/dev/null; then
     pg_ctlcluster 15 main start
 fi
 su postgres -c "psql -q -c \"ALTER ROLE postgres PASSWORD 'postgres'\""
@@ -20,7 +20,7 @@ test)
     ;;
 print)
     shift
-    if ! psql -h localhost -U postgres -lqtA | cut -d'|' -f1 | grep -qx shopaid; then
+    if ! psql -h localhost -U postgres -lqtA | cut -d'|' -f1 | grep -x shopaid >/dev/null; then
         psql -h localhost -U postgres -q -c "CREATE DATABASE shopaid"
         psql -h localhost -U postgres -d shopaid -q -v ON_ERROR_STOP=1 -f src/Schema.sql -f stubs/SampleBill.sql
     fi
