@@ -18,7 +18,7 @@ INSERT INTO billline VALUES (7, '2026-01-05', 'SA', 42, 1, 'X1', 'Prod A', 2, 10
     (8, '2026-01-05', 'SA', 47, 1, 'X1', 'Prod A', 1, 0, 100, 100, 5);"
 
     Public Sub New()
-        Dim shop As New NpgsqlConnectionStringBuilder(If(Environment.GetEnvironmentVariable("SHOPAID_CONNECTION"), "Host=localhost;Database=shopaid;Username=postgres;Password=postgres"))
+        Dim shop As New NpgsqlConnectionStringBuilder(Fennoren.Web.Help.Helper.GetConnection().ConnectionString)
         shop.Database = "shopaid_test"
         Run(New NpgsqlConnectionStringBuilder(shop.ConnectionString) With {.Database = "postgres"}.ConnectionString, "DROP DATABASE IF EXISTS shopaid_test", "CREATE DATABASE shopaid_test")
         Run(shop.ConnectionString, File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Schema.sql")), Bills)
