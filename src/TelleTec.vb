@@ -398,7 +398,7 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
             End If
 
             productlistcount = DtSetProduct.Tables("Product").Rows.Count
-            If productlistcount > 5 Then
+            If productlistcount < 5 Then
                 For count1 As Integer = 1 To 5 - productlistcount
                     drNew = DtSetProduct.Tables("Product").NewRow()
                     DtSetProduct.Tables("Product").Rows.Add(drNew)
@@ -435,7 +435,7 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
 
             Errchk = 18
             For Each RowDt In DtSetProduct.Tables(0).Rows
-                Subtotal += Convert.ToDouble(RowDt.Item("GrossAmount"))
+                If RowDt.Item("GrossAmount") IsNot DBNull.Value Then Subtotal += Convert.ToDouble(RowDt.Item("GrossAmount"))
             Next
             ' Other debit and other credit are added together into one figure, so 50 and 20
             ' print as 70.
@@ -527,7 +527,7 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
                 TempDataBuilder.Append(",")
                 TempDataBuilder.Append(ControlChars.CrLf)
             End If
-            If (DtSet.Tables("Customer").Rows(0).Item("DACityName") <> "" And DtSet.Tables("Customer").Rows(0).Item("DAPinCode") <> "") = True Then
+            If (DtSet.Tables("Customer").Rows(0).Item("CACityName") <> "" And DtSet.Tables("Customer").Rows(0).Item("CAPinCode") <> "") = True Then
                 TempDataBuilder.Append(DtSet.Tables("Customer").Rows(0).Item("CACityName") & " - " & DtSet.Tables("Customer").Rows(0).Item("CAPinCode"))
                 TempDataBuilder.Append(ControlChars.CrLf)
             ElseIf (DtSet.Tables("Customer").Rows(0).Item("CACityName") <> "") = True Then
@@ -535,7 +535,7 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
                 TempDataBuilder.Append(ControlChars.CrLf)
             End If
             Errchk = 16
-            If (DtSet.Tables("Customer").Rows(0).Item("DAMobile") <> "") = True Then
+            If (DtSet.Tables("Customer").Rows(0).Item("CAMobile") <> "") = True Then
                 TempDataBuilder.Append("T : " & DtSet.Tables("Customer").Rows(0).Item("CAMobile"))
             End If
             Me.RPrint.xrcellShipToAddress.Text = TempDataBuilder.ToString
@@ -583,7 +583,7 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
 
             Me.RPrint.xrcellBillToAddress.Text = TempDataBuilder.ToString
             TempDataBuilder.Remove(0, TempDataBuilder.Length)
-            Me.RPrint.xrcellTin1.Text = CStr(DtSet.Tables("Customer").Rows(0).Item("TINNumber"))
+            Me.RPrint.xrcellTin.Text = CStr(DtSet.Tables("Customer").Rows(0).Item("TINNumber"))
         End If
     End Function
 

@@ -10,6 +10,8 @@ Public Class BillPrintTests
         Assert.Contains(report.xrlblTitle, report.ReportHeader.Controls)
         Assert.Equal("TAX INVOICE", report.xrlblTitle.Text)
         Assert.Equal(8, report.XrTable2.Rows(0).Cells.Count)
+        Assert.Equal(report.xrtblStoreDetails.Location.X + report.xrtblStoreDetails.Size.Width, report.XrTable1.Location.X)
+        Assert.Equal(report.xrtblBillTo.Size.Width, report.XrTable1.Location.X + report.XrTable1.Size.Width)
     End Sub
 
     <Fact>
