@@ -9,6 +9,7 @@ if ! command -v mono >/dev/null; then
     DEBIAN_FRONTEND=noninteractive apt-get install -y -q mono-devel
 fi
 if ! pg_lsclusters -h | grep online >/dev/null; then
+    rm -f /var/run/postgresql/.s.PGSQL.5432.lock  # left by a server that was killed
     pg_ctlcluster 15 main start
 fi
 su postgres -c "psql -q -c \"ALTER ROLE postgres PASSWORD 'postgres'\""
