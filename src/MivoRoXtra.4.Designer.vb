@@ -1,4 +1,0 @@
-Partial Public Class MivoRoXtra
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class MivoRoXtra
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
