@@ -1,10 +1,3 @@
-Imports Fennoren.ShopAidInterfaces
-Imports Fennoren.ShopAid4Sql
-
-Imports Fennoren.Bill.Transaction.Base
-Imports Fennoren.Bill.Transaction.DB
-
-Imports Fennoren.Text.Esq
 Imports DevExpress.XtraReports.UI
 
 Partial Public Class MivoRoXtra1

@@ -7,7 +7,6 @@ Imports System.Text
 Imports Fennoren.Shopaid.Interfaces
 Imports DevExpress.XtraReports.UI
 Imports Fennoren.Shopaid
-Imports Fennoren.Shopaid.Data4Sql
 
 ''' <summary>
 ''' Builds the laser-printed sales invoice for one bill, identified by store, date, series and
