@@ -23,7 +23,6 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
     Private Print_Type As String
     Private Print_FilePath As String
     Private Print_Mode As String
-    Private Print_ImagePath As String
 
     Public Property StoreCode() As Integer Implements Shopaid.Interfaces.IBillPrint.StoreCode
         Get
@@ -112,8 +111,6 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
     Dim ParamTable As Hashtable
     Dim Errchk As Double
     Dim RPrint As MivoRoXtra
-    Dim totgamt As Double
-    Dim tottaxamt As Double
     Dim Precison4XRpt As String
 #End Region
 
@@ -129,14 +126,8 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
             Dim strWhere As String
             Dim drNew As DataRow
             Dim productlistcount As Integer
-            Dim grandtotal As Double
             Dim Transportation As Double
-            Dim grosstotal As Double
             Dim Subtotal As Double
-            Dim TotalQty As Double
-            Dim Totalmrp As Double
-            Dim kncst As Double
-            Dim roundoff As Double
             Dim stringreader4 As System.IO.StringReader
             Dim addressfeedback As String
             Dim BuyOnFeedBack As String
@@ -411,14 +402,8 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
             RPrint.DataSource = DtSetProduct
             RPrint.DataMember = "Product"
 
-            grosstotal = 0.0
             Transportation = 0.0
-            grandtotal = 0.0
             Subtotal = 0.0
-            TotalQty = 0.0
-            Totalmrp = 0.0
-            kncst = 0.0
-            roundoff = 0.0
             RPrint.xrcellCodeValue.DataBindings.Add("Text", DtSetProduct, "Product.AlternateProductCodes")
             RPrint.xrcellDescriptionValue.DataBindings.Add("Text", DtSetProduct, "Product.ProductName")
             RPrint.xrcellQtyValue.DataBindings.Add("Text", DtSetProduct, "Product.Quantity")
@@ -597,7 +582,5 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
         StringRdr = Nothing
         ParamTable = Nothing
         RPrint = Nothing
-        totgamt = 0.0
-        tottaxamt = 0.0
     End Sub
 End Class
