@@ -128,11 +128,11 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
             Dim productlistcount As Integer
             Dim Transportation As Double
             Dim Subtotal As Double
-            Dim stringreader4 As System.IO.StringReader
+            Dim ProductReader As StringReader
             Dim addressfeedback As String
-            Dim BuyOnFeedBack As String
+            Dim ShipToFeedBack As String
             Dim addressarray As String()
-            Dim BuyOnAddressArray As String()
+            Dim ShipToAddressArray As String()
             Dim RowDt As DataRow
 
             ' Errchk records the last step reached, and the catch block appends it to the
@@ -188,11 +188,11 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
             If TempData = "No Record Found" Then Throw New ApplicationException("Invalid Detail")
 
             Errchk = 5.1
-            stringreader4 = New System.IO.StringReader(TempData)
+            ProductReader = New StringReader(TempData)
             DtSetProduct = New DataSet
             ' The line items get their own DataSet because it becomes the report's data source
             ' and must not be disposed with DtSet.
-            DtSetProduct.ReadXml(stringreader4)
+            DtSetProduct.ReadXml(ProductReader)
 
             TempDataBuilder.Append(TempData)
             ' The header, customer and detail fragments are separate XML documents, so they
@@ -270,24 +270,24 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
                 addressfeedback = Me.SI.TextFeedBack
                 If addressfeedback IsNot Nothing Then addressarray = addressfeedback.Split("|".ToCharArray)
                 If addressfeedback IsNot Nothing Then
-                    If addressarray IsNot Nothing AndAlso addressarray(3).ToString <> "" Then
-                        TempDataBuilder.Append(addressarray(3).ToString)
+                    If addressarray IsNot Nothing AndAlso addressarray(3) <> "" Then
+                        TempDataBuilder.Append(addressarray(3))
                         TempDataBuilder.Append(ControlChars.CrLf)
                     End If
-                    If addressarray IsNot Nothing AndAlso addressarray(4).ToString <> "" Then
-                        TempDataBuilder.Append(addressarray(4).ToString)
+                    If addressarray IsNot Nothing AndAlso addressarray(4) <> "" Then
+                        TempDataBuilder.Append(addressarray(4))
                         TempDataBuilder.Append(ControlChars.CrLf)
                     End If
-                    If addressarray IsNot Nothing AndAlso addressarray(5).ToString <> "" Then
-                        TempDataBuilder.Append(addressarray(5).ToString)
+                    If addressarray IsNot Nothing AndAlso addressarray(5) <> "" Then
+                        TempDataBuilder.Append(addressarray(5))
                         TempDataBuilder.Append(ControlChars.CrLf)
                     End If
-                    If addressarray IsNot Nothing AndAlso addressarray(6).ToString <> "" Then
-                        TempDataBuilder.Append(addressarray(6).ToString)
+                    If addressarray IsNot Nothing AndAlso addressarray(6) <> "" Then
+                        TempDataBuilder.Append(addressarray(6))
                         TempDataBuilder.Append(ControlChars.CrLf)
                     End If
-                    If addressarray IsNot Nothing AndAlso addressarray(2).ToString <> "" Then
-                        TempDataBuilder.Append("T :" & addressarray(2).ToString)
+                    If addressarray IsNot Nothing AndAlso addressarray(2) <> "" Then
+                        TempDataBuilder.Append("T :" & addressarray(2))
                         TempDataBuilder.Append(ControlChars.CrLf)
                     End If
                 Else
@@ -341,10 +341,10 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
                 ' The same feedback string is read again for ship-to. Here field 0 is the name
                 ' and field 1 is the phone, each falling back to the Customer table when
                 ' empty.
-                BuyOnFeedBack = Me.SI.TextFeedBack
-                If BuyOnFeedBack IsNot Nothing Then BuyOnAddressArray = BuyOnFeedBack.Split("|".ToCharArray)
-                If BuyOnFeedBack IsNot Nothing AndAlso BuyOnAddressArray(0).ToString <> "" Then
-                    TempDataBuilder.Append(BuyOnAddressArray(0).ToString)
+                ShipToFeedBack = Me.SI.TextFeedBack
+                If ShipToFeedBack IsNot Nothing Then ShipToAddressArray = ShipToFeedBack.Split("|".ToCharArray)
+                If ShipToFeedBack IsNot Nothing AndAlso ShipToAddressArray(0) <> "" Then
+                    TempDataBuilder.Append(ShipToAddressArray(0))
                     TempDataBuilder.Append(ControlChars.CrLf)
                 Else
                     If (DtSet.Tables("Customer").Rows(0).Item("CustomerName") <> "") = True Then
@@ -375,8 +375,8 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
                 ' The line break is always added so the phone line stays separate even when
                 ' CAddress3 is empty.
                 TempDataBuilder.Append(ControlChars.CrLf)
-                If BuyOnFeedBack IsNot Nothing AndAlso BuyOnAddressArray(1).ToString <> "" Then
-                    TempDataBuilder.Append("T : " & BuyOnAddressArray(1).ToString)
+                If ShipToFeedBack IsNot Nothing AndAlso ShipToAddressArray(1) <> "" Then
+                    TempDataBuilder.Append("T : " & ShipToAddressArray(1))
                 Else
                     If (DtSet.Tables("Customer").Rows(0).Item("DAMobile") <> "") = True Then
                         TempDataBuilder.Append("T : " & DtSet.Tables("Customer").Rows(0).Item("DAMobile"))
@@ -415,7 +415,7 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
             RPrint.xrcellTaxValue.DataBindings.Add("Text", DtSetProduct, "Product.Tax")
             RPrint.xrcellTotalAmtValue.DataBindings.Add("Text", DtSetProduct, "Product.GrossAmount", Precison4XRpt)
 
-            If RPrint.xrcellDisValue.Text.ToString.Trim = "" Then RPrint.xrcellDisValue.Text = "0.00"
+            If RPrint.xrcellDisValue.Text.Trim = "" Then RPrint.xrcellDisValue.Text = "0.00"
 
             Errchk = 18
             For Each RowDt In DtSetProduct.Tables(0).Rows
@@ -424,7 +424,7 @@ Public Class TelleTec : Implements Shopaid.Interfaces.IBillPrint
             ' Other debit and other credit are added together into one figure, so 50 and 20
             ' print as 70.
             Transportation += Convert.ToDouble(DtSet.Tables("BillHeader").Rows(0).Item("OtherDebit")) + Convert.ToDouble(DtSet.Tables("BillHeader").Rows(0).Item("otherCredit"))
-            Me.RPrint.xrcellTransportationValue.Text = Format(Transportation.ToString, "FIXED")
+            Me.RPrint.xrcellTransportationValue.Text = Format(Transportation, "FIXED")
 
             ' VAT is printed exactly as stored, with no formatting.
             Me.RPrint.xrcellKNCSTValue.Text = CStr(DtSet.Tables("BillHeader").Rows(0).Item("TotalVAT"))
